@@ -1,0 +1,46 @@
+Public Class Welcome1
+
+    Dim Zložka As New FolderBrowserDialog
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Try
+            My.Computer.FileSystem.DeleteFile(MainForm.Umiestnenie & "\GTALocation.txt")
+        Catch ex As Exception
+
+        End Try
+        ' The old file is deleted first because this write appends.
+        My.Computer.FileSystem.WriteAllText(MainForm.Umiestnenie & "\GTALocation.txt", RichTextBox1.Text, True)
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Zložka.ShowDialog = Windows.Forms.DialogResult.OK Then
+            RichTextBox1.Text = Zložka.SelectedPath
+        End If
+    End Sub
+
+    Private Sub RichTextBox1_TextChanged(sender As Object, e As EventArgs) Handles RichTextBox1.TextChanged
+        ' Continue stays enabled only while every listed game file and the x64 folder exist. Each
+        ' edit rechecks them.
+        If My.Computer.FileSystem.FileExists(RichTextBox1.Text & "\GTA5.exe") And My.Computer.FileSystem.FileExists(RichTextBox1.Text & "\GTAVLauncher.exe") And My.Computer.FileSystem.FileExists(RichTextBox1.Text & "\x64a.rpf") And My.Computer.FileSystem.FileExists(RichTextBox1.Text & "\x64b.rpf") And My.Computer.FileSystem.FileExists(RichTextBox1.Text & "\x64c.rpf") And My.Computer.FileSystem.FileExists(RichTextBox1.Text & "\x64d.rpf") And My.Computer.FileSystem.FileExists(RichTextBox1.Text & "\d3dcompiler_46.dll") And My.Computer.FileSystem.FileExists(RichTextBox1.Text & "\d3dcsx_46.dll") And My.Computer.FileSystem.DirectoryExists(RichTextBox1.Text & "\x64") Then
+            Button1.Enabled = True
+        Else
+            Button1.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' End stops the whole application, not just this window.
+    ''' </summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        End
+    End Sub
+
+    Private Sub Welcome1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If My.Computer.FileSystem.FileExists(MainForm.Umiestnenie & "\GTALocation.txt") Then
+            ' Loading a saved location raises TextChanged, so a valid saved path enables Continue
+            ' straight away.
+            RichTextBox1.LoadFile(MainForm.Umiestnenie & "\GTALocation.txt", RichTextBoxStreamType.PlainText)
+        End If
+    End Sub
+End Class
