@@ -497,7 +497,7 @@ Public Class AddMod
         ListBox1.Items.Remove(ListBox1.SelectedItem)
         ListBox2.Items.Remove(ListBox2.SelectedItem)
         Try
-            ListBox1.SelectedIndex = 0
+            ListBox2.SelectedIndex = 0
         Catch ex As Exception
             Button3.Enabled = False
         End Try

@@ -9,7 +9,7 @@ Public Class FindMods
             Dim reqFileList As FileInfo() = reqDirInfo.GetFiles("*.asi", SearchOption.AllDirectories)
             For Each reqFile As FileInfo In reqFileList
                 FileLocation.Items.Add(reqFile.FullName)
-                Names.Items.Add(reqFile)
+                Names.Items.Add(reqFile.Name)
             Next
         End If
         If CheckBox2.Checked = True Then
@@ -17,7 +17,7 @@ Public Class FindMods
             Dim reqFileList2 As FileInfo() = reqDirInfo.GetFiles("*.lua", SearchOption.AllDirectories)
             For Each reqFile As FileInfo In reqFileList2
                 FileLocation.Items.Add(reqFile.FullName)
-                Names.Items.Add(reqFile)
+                Names.Items.Add(reqFile.Name)
             Next
         End If
         If CheckBox3.Checked = True Then
@@ -25,34 +25,34 @@ Public Class FindMods
             Dim reqFileList2 As FileInfo() = reqDirInfo.GetFiles("*.dll", SearchOption.AllDirectories)
             For Each reqFile As FileInfo In reqFileList2
                 ' The names below are the game's own libraries and are never listed. The match is
-                ' exact and case-sensitive on the string ToString returns for each file.
-                If reqFile.ToString() = "bink2w64.dll" Then
+                ' exact and case-sensitive on each file's name.
+                If reqFile.Name = "bink2w64.dll" Then
                 Else
-                    If reqFile.ToString = "d3dcompiler_46.dll" Then
+                    If reqFile.Name = "d3dcompiler_46.dll" Then
                     Else
-                        If reqFile.ToString = "d3dcsx_46.dll" Then
+                        If reqFile.Name = "d3dcsx_46.dll" Then
                         Else
-                            If reqFile.ToString = "GFSDK_ShadowLib.win64.dll" Then
+                            If reqFile.Name = "GFSDK_ShadowLib.win64.dll" Then
                             Else
-                                If reqFile.ToString = "GFSDK_TXAA.win64.dll" Then
+                                If reqFile.Name = "GFSDK_TXAA.win64.dll" Then
                                 Else
-                                    If reqFile.ToString = "GFSDK_TXAA_AlphaResolve.win64.dll" Then
+                                    If reqFile.Name = "GFSDK_TXAA_AlphaResolve.win64.dll" Then
                                     Else
-                                        If reqFile.ToString = "steam_api.dll" Then
+                                        If reqFile.Name = "steam_api.dll" Then
                                         Else
-                                            If reqFile.ToString = "steam_api64.dll" Then
+                                            If reqFile.Name = "steam_api64.dll" Then
                                             Else
-                                                If reqFile.ToString = "steamclient.dll" Then
+                                                If reqFile.Name = "steamclient.dll" Then
                                                 Else
-                                                    If reqFile.ToString = "DSETUP.dll" Then
+                                                    If reqFile.Name = "DSETUP.dll" Then
                                                     Else
-                                                        If reqFile.ToString = "dsetup32.dll" Then
+                                                        If reqFile.Name = "dsetup32.dll" Then
                                                         Else
                                                             ' Both lists always get the same item in the same
                                                             ' order. A given index then means the same file in
                                                             ' each, which Names_SelectedIndexChanged relies on.
                                                             FileLocation.Items.Add(reqFile.FullName)
-                                                            Names.Items.Add(reqFile)
+                                                            Names.Items.Add(reqFile.Name)
                                                         End If
                                                     End If
                                                 End If
@@ -71,7 +71,7 @@ Public Class FindMods
             Dim reqFileList2 As FileInfo() = reqDirInfo.GetFiles("*.xml", SearchOption.AllDirectories)
             For Each reqFile As FileInfo In reqFileList2
                 FileLocation.Items.Add(reqFile.FullName)
-                Names.Items.Add(reqFile)
+                Names.Items.Add(reqFile.Name)
             Next
         End If
 
@@ -161,7 +161,7 @@ Public Class FindMods
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        If Names.Items.Count > 1 Then
+        If Names.SelectedIndex = -1 Then
             Names.SelectedIndex = 0
             Pridať1mod()
         Else

@@ -2,10 +2,10 @@ Imports System.IO
 Public Class MusicManager
 
     ''' <summary>
-    ''' The path is built once, when the form is created, from the current user name. RefreshList
+    ''' The path is built once, when the form is created, from the user's Documents folder. RefreshList
     ''' and DeleteAllMusic both work on this same User Music folder.
     ''' </summary>
-    Private dirinfo As New DirectoryInfo("C:\Users\" & Environment.UserName & "\Documents\Rockstar Games\GTA V\User Music")
+    Private dirinfo As New DirectoryInfo(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Rockstar Games\GTA V\User Music")
     Private files() As FileInfo
 
     Private Sub MusicManager_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -13,7 +13,7 @@ Public Class MusicManager
     End Sub
 
     ''' <summary>
-    ''' ListBox1 is hidden and holds full paths at the same indices as the FileInfo entries shown in
+    ''' ListBox1 is hidden and holds full paths at the same indices as the file names shown in
     ''' ListBox2. Mirroring the selection lets DeleteSelectedSong read the path from ListBox1.
     ''' </summary>
     Private Sub ListBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox2.SelectedIndexChanged
@@ -35,19 +35,19 @@ Public Class MusicManager
         files = dirinfo.GetFiles("*.mp3", SearchOption.AllDirectories)
         For Each fi As FileInfo In files
             ListBox1.Items.Add(fi.FullName)
-            ListBox2.Items.Add(fi)
+            ListBox2.Items.Add(fi.Name)
         Next
 
         files = dirinfo.GetFiles("*.wav", SearchOption.AllDirectories)
         For Each fi As FileInfo In files
             ListBox1.Items.Add(fi.FullName)
-            ListBox2.Items.Add(fi)
+            ListBox2.Items.Add(fi.Name)
         Next
 
         files = dirinfo.GetFiles("*.m4a", SearchOption.AllDirectories)
         For Each fi As FileInfo In files
             ListBox1.Items.Add(fi.FullName)
-            ListBox2.Items.Add(fi)
+            ListBox2.Items.Add(fi.Name)
         Next
 
         If ListBox1.Items.Count = 0 Then
@@ -101,7 +101,7 @@ Public Class MusicManager
     End Sub
 
     Private Sub OpenMusicFolderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenMusicFolderToolStripMenuItem.Click
-        Process.Start("C:\Users\" & Environment.UserName & "\Documents\Rockstar Games\GTA V\User Music")
+        Process.Start(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Rockstar Games\GTA V\User Music")
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -116,7 +116,7 @@ Public Class MusicManager
             MainForm.SongName = OpenFileDialog1.SafeFileName
             CopyMusic.ShowDialog()
 
-            If My.Computer.FileSystem.FileExists("C:\Users\" & Environment.UserName & "\Documents\Rockstar Games\GTA V\User Music\" & MainForm.SongName) Then
+            If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Rockstar Games\GTA V\User Music\" & MainForm.SongName) Then
                 ListBox1.Items.Add(MainForm.Song)
                 ListBox2.Items.Add(MainForm.SongName)
             End If
@@ -136,12 +136,12 @@ Public Class MusicManager
         Dim txt As DialogResult
         txt = MsgBox("Delete all music?", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Delete music?")
         If txt = Windows.Forms.DialogResult.Yes Then
-            If My.Computer.FileSystem.DirectoryExists("C:\Users\" & Environment.UserName & "\Documents\Rockstar Games\GTA V\User Music") Then
+            If My.Computer.FileSystem.DirectoryExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Rockstar Games\GTA V\User Music") Then
                 Try
                     ' The folder is removed with all its contents and then recreated, so it still
                     ' exists when RefreshList calls GetFiles on it.
-                    My.Computer.FileSystem.DeleteDirectory("C:\Users\" & Environment.UserName & "\Documents\Rockstar Games\GTA V\User Music", FileIO.DeleteDirectoryOption.DeleteAllContents)
-                    My.Computer.FileSystem.CreateDirectory("C:\Users\" & Environment.UserName & "\Documents\Rockstar Games\GTA V\User Music")
+                    My.Computer.FileSystem.DeleteDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Rockstar Games\GTA V\User Music", FileIO.DeleteDirectoryOption.DeleteAllContents)
+                    My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Rockstar Games\GTA V\User Music")
                     MsgBox("Music deleted", MsgBoxStyle.Information, "Delete all music")
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Delete all music")
@@ -149,7 +149,7 @@ Public Class MusicManager
             Else
                 ' A missing folder is created here so the RefreshList that follows has a folder to
                 ' list.
-                My.Computer.FileSystem.CreateDirectory("C:\Users\" & Environment.UserName & "\Documents\Rockstar Games\GTA V\User Music")
+                My.Computer.FileSystem.CreateDirectory(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Rockstar Games\GTA V\User Music")
                 MsgBox("Music deleted", MsgBoxStyle.Information, "Delete all music")
             End If
             RefreshList()
