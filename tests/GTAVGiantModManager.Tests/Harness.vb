@@ -4,7 +4,7 @@
 ''' stand-in, a copy of the game stand-in, and a timer that answers the windows the program opens.
 ''' </summary>
 Friend Module Harness
-    Public Root, Data, Game As String
+    Public Root, Data, Game, Music As String
     ''' <summary>Caption and text of each message box, in the order they were shown.</summary>
     Public Messages As New List(Of String)
     ''' <summary>The button that the next message boxes are answered with.</summary>
@@ -28,12 +28,18 @@ Friend Module Harness
         Game = Root & "/game"
         Data = Root & "/ProgramData/SelroBex/GTA V Giant mod manager"
         Directory.CreateDirectory(Root)
-        Process.Start("cp", "-a """ & StubGame() & """ """ & Game & """").WaitForExit()
+        Music = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "/Rockstar Games/GTA V/User Music"
+        If Directory.Exists(Music) Then Directory.Delete(Music, True)
+        CopyGame(StubGame(), Game)
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "PathName", Root & "/Windows")
         Messages.Clear()
         Steps.Clear()
         Answer = DialogResult.Yes
         Ticker.Start()
+    End Sub
+
+    Public Sub CopyGame(from As String, target As String)
+        Process.Start("cp", "-a """ & from & """ """ & target & """").WaitForExit()
     End Sub
 
     Private Function StubGame() As String
