@@ -1,4 +1,5 @@
 Public Class AddModTests
+    Inherits ProgramTest
     <Fact>
     Public Sub RemovingFilesKeepsPathsAndNamesInStep()
         NewWorld()

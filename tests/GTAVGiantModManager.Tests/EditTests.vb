@@ -1,5 +1,6 @@
 ''' <summary>Mods > Edit selected mod, and the File > Editor text editor.</summary>
 Public Class EditTests
+    Inherits ProgramTest
     <Fact>
     Public Sub EditModWritesRemovedAddedFilesAndNewName()
         NewWorld()

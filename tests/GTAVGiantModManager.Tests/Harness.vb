@@ -12,6 +12,8 @@ Friend Module Harness
     Private ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
     Private WithEvents Ticker As New Timer With {.Interval = 20}
     Private Busy As Boolean
+    ''' <summary>What went wrong while the harness acted on a window; the test fails with it.</summary>
+    Public Failure As Exception
 
     Public ReadOnly Property App As Global.GTA_V_Giant_Mod_Manager.My.MyProject.MyForms
         Get
@@ -33,6 +35,7 @@ Friend Module Harness
         CopyGame(StubGame(), Game)
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "PathName", Root & "/Windows")
         Messages.Clear()
+        Failure = Nothing
         Steps.Clear()
         Answer = DialogResult.Yes
         Ticker.Start()
@@ -111,10 +114,24 @@ Friend Module Harness
                 Busy = True
                 f.BeginInvoke(Sub()
                                   Busy = False
-                                  act(f)
+                                  Try
+                                      act(f)
+                                  Catch ex As Exception
+                                      Failure = ex
+                                      f.Close()
+                                  End Try
                               End Sub)
                 Exit Sub
             End If
         Next
     End Sub
 End Module
+
+''' <summary>Fails the test with what went wrong inside a window the program showed.</summary>
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Failure IsNot Nothing Then Throw New Exception("Failed inside a window", Failure)
+    End Sub
+End Class

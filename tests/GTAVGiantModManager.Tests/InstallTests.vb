@@ -1,4 +1,5 @@
 Public Class InstallTests
+    Inherits ProgramTest
     <Fact>
     Public Sub InstallMovesFilesIntoGameScriptsAndAddinsAndRecordsOneMod()
         NewWorld()

@@ -1,5 +1,6 @@
 ''' <summary>The main window's jobs on the mod list: status, enable/disable, remove, refresh, all mods.</summary>
 Public Class ModListTests
+    Inherits ProgramTest
     Private ReadOnly Property Main As MainForm
         Get
             Return App.MainForm

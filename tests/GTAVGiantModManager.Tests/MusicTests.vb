@@ -1,4 +1,5 @@
 Public Class MusicTests
+    Inherits ProgramTest
     <Fact>
     Public Sub AddMusicCopiesTheSongIntoUserMusic()
         NewWorld()

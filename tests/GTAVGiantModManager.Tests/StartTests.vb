@@ -1,6 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
+    Inherits ProgramTest
     <Fact>
     Public Sub FirstStartAcceptsLicenceSavesLocationAndListsMods()
         NewWorld()

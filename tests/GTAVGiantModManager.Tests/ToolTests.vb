@@ -1,5 +1,6 @@
 ''' <summary>Settings, Find mods, Delete log files and Run GTA V > Social Club.</summary>
 Public Class ToolTests
+    Inherits ProgramTest
     <Fact>
     Public Sub SettingsAcceptsAnotherCopyOfTheGame()
         NewWorld()
