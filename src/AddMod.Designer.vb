@@ -42,6 +42,7 @@ Partial Class AddMod
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(210, 17)
         Me.ListBox1.TabIndex = 0
+        Me.ListBox1.Visible = False
         '
         'ListBox2
         '

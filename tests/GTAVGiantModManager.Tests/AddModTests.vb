@@ -7,10 +7,10 @@ Public Class AddModTests
         Expect(Of AddMod)(Sub(f)
                               f.Button2.PerformClick()
                               f.Button2.PerformClick()
+                              f.ListBox2.SelectedIndex = 1
+                              f.Button3.PerformClick()
+                              f.Button3.PerformClick()
                               f.Button2.PerformClick()
-                              f.ListBox2.SelectedIndex = 0
-                              f.Button3.PerformClick()
-                              f.Button3.PerformClick()
                               f.TextBox1.Text = "Mod C"
                               f.Button1.PerformClick()
                           End Sub)

@@ -39,6 +39,13 @@ Friend Module Harness
         Steps.Clear()
         Answer = DialogResult.Yes
         Ticker.Start()
+        RemoveHandler Application.ThreadException, AddressOf Caught
+        AddHandler Application.ThreadException, AddressOf Caught
+    End Sub
+
+    ''' <summary>An error that the program's windows raise while they draw or handle input.</summary>
+    Private Sub Caught(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        Failure = e.Exception
     End Sub
 
     Public Sub CopyGame(from As String, target As String)
