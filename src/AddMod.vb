@@ -494,8 +494,10 @@ Public Class AddMod
     End Sub
 
     Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
-        ListBox1.Items.Remove(ListBox1.SelectedItem)
-        ListBox2.Items.Remove(ListBox2.SelectedItem)
+        If ListBox2.SelectedIndex > -1 Then
+            ListBox1.Items.RemoveAt(ListBox2.SelectedIndex)
+            ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
+        End If
         Try
             ListBox2.SelectedIndex = 0
         Catch ex As Exception

@@ -83,10 +83,15 @@ Public Class DisableAllMods
             ' Reset to -1 so the first increment in Working selects item 0.
             Files.SelectedIndex = -1
             FileNames.SelectedIndex = -1
-        Catch ex As Exception
+        Catch ex As ArgumentOutOfRangeException
             Timer1.Stop()
             Hodnota = 0
             Working()
+        Catch ex As Exception
+            ' A mod whose list files cannot be read stops the run before any file is moved.
+            Timer1.Stop()
+            BigError()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
         End Try
     End Sub
 

@@ -717,6 +717,7 @@ Public Class EditMod
 
                 ListBox1.SelectedIndex = 0
                 ListBox2.SelectedIndex = 0
+                ListBox3.Items.Add(ListBox2.SelectedItem)
 
                 ListBox1.Items.Remove(ListBox1.SelectedItem)
                 ListBox2.Items.Remove(ListBox2.SelectedItem)
@@ -824,6 +825,7 @@ Public Class EditMod
         Catch ex As Exception
             MsgBox("Error :" & ex.Message, MsgBoxStyle.Critical, "Error :(")
             Me.Close()
+            Exit Sub
         End Try
 
 

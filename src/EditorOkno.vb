@@ -191,11 +191,13 @@ Public Class EditorOkno
             If Súbor = "" Then
                 Dim dialog As DialogResult = MsgBox("Save file?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, "Save file?")
                 If dialog = Windows.Forms.DialogResult.Yes Then
+                    ' A cancelled or failed save leaves Zmney set and keeps the editor open.
                     UložiťAko()
+                    e.Cancel = Zmney
                 ElseIf dialog = Windows.Forms.DialogResult.No Then
-                    ' e.Cancel is never set in this handler, so the form closes after any answer,
-                    ' including Cancel.
                     Exit Sub
+                Else
+                    e.Cancel = True
                 End If
             Else
                 Dim dialog As DialogResult = MsgBox("Save file?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, "Save file?")
@@ -211,9 +213,12 @@ Public Class EditorOkno
                                 MsgBox("File saved", MsgBoxStyle.Information, "File saved")
                             Catch ex As Exception
                                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
+                                e.Cancel = True
                             End Try
                         ElseIf dialogik = Windows.Forms.DialogResult.No Then
                             Exit Sub
+                        Else
+                            e.Cancel = True
                         End If
 
                     Else
@@ -222,11 +227,14 @@ Public Class EditorOkno
                             MsgBox("File saved", MsgBoxStyle.Information, "File saved")
                         Catch ex As Exception
                             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
+                            e.Cancel = True
                         End Try
                     End If
 
                 ElseIf dialog = Windows.Forms.DialogResult.No Then
 
+                Else
+                    e.Cancel = True
                 End If
             End If
 
@@ -277,8 +285,12 @@ Zavri:
         ' it is used only once.
         If My.Computer.FileSystem.FileExists(MainForm.Umiestnenie + "\Otvoriť.txt") Then
             Dim cesta As String = My.Computer.FileSystem.ReadAllText(MainForm.Umiestnenie + "\Otvoriť.txt")
-            RichTextBox1.Text = My.Computer.FileSystem.ReadAllText(cesta)
-            Súbor = cesta
+            Try
+                RichTextBox1.Text = My.Computer.FileSystem.ReadAllText(cesta)
+                Súbor = cesta
+            Catch ex As Exception
+                MsgBox("Unable to open file")
+            End Try
             My.Computer.FileSystem.DeleteFile(MainForm.Umiestnenie + "\Otvoriť.txt")
             ' Cleared after the Text assignment for the same reason as in the Open handler.
             Zmney = False

@@ -22,15 +22,17 @@ Public Class EnableAllMods
                 End If
                 Working()
             Catch ex As Exception
-                If ex.Message = "The file exists" Then
+                If ex.Message = "The file exists." & vbNewLine Then
                     MsgBox(1)
                     Try
                         My.Computer.FileSystem.DeleteFile(Files.SelectedItem)
                         Hodnota -= 1
+                        Files.SelectedIndex -= 1
+                        FileNames.SelectedIndex -= 1
                         Working()
                         Exit Try
                     Catch ex2 As Exception
-                        MsgBox(ex.Message, 16, "Error :(")
+                        MsgBox(ex2.Message, 16, "Error :(")
                         Working()
                     End Try
                     Exit Sub
@@ -72,14 +74,19 @@ Public Class EnableAllMods
             ' Set back to -1 so that Working's first step selects entry 0.
             Files.SelectedIndex = -1
             FileNames.SelectedIndex = -1
-        Catch ex As Exception
-            ' Collection ends here. Stepping SelectedIndex past the last mod throws, as does a
-            ' missing list file, and either one starts the moves.
+        Catch ex As ArgumentOutOfRangeException
+            ' Collection ends here. Stepping SelectedIndex past the last mod throws, and that
+            ' starts the moves.
             Timer1.Stop()
             CountModFiles = Files.Items.Count
             Hodnota = 0
             Working()
             Exit Sub
+        Catch ex As Exception
+            ' A mod whose list files cannot be read stops the run before any file is moved.
+            Timer1.Stop()
+            BigError()
+            MsgBox(ex.Message, 16, "Error :(")
         End Try
     End Sub
 

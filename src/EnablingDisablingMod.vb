@@ -58,11 +58,11 @@ Public Class EnablingDisablingMod
                             Disablingac()
 
                         Catch ex3 As Exception
-                            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
+                            MsgBox(ex3.Message, MsgBoxStyle.Critical, "Error :(")
                             Disablingac()
                         End Try
                     Catch ex2 As Exception
-                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
+                        MsgBox(ex2.Message, MsgBoxStyle.Critical, "Error :(")
                         Disablingac()
                     End Try
 
@@ -94,13 +94,13 @@ Public Class EnablingDisablingMod
                 My.Computer.FileSystem.MoveFile(MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem, Files.SelectedItem)
                 Enablingac()
             Catch ex As Exception
-                If ex.Message() = "The file exist." & vbNewLine Then
-                    My.Computer.FileSystem.DeleteFile(MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem)
+                If ex.Message() = "The file exists." & vbNewLine Then
+                    My.Computer.FileSystem.DeleteFile(Files.SelectedItem)
                     Try
                         My.Computer.FileSystem.MoveFile(MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem, Files.SelectedItem)
                         Enablingac()
                     Catch ex3 As Exception
-                        MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
+                        MsgBox(ex3.Message, MsgBoxStyle.Critical, "Error :(")
                         Enablingac()
 
                     End Try

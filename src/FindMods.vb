@@ -137,19 +137,23 @@ Public Class FindMods
 
             ' Reset so the next mod searches again from 1.
             Hodnota = 0
-            OznačiťĎalšie()
         End If
     End Sub
 
     Private Sub OznačiťĎalšie()
 
         Try
-            ' Past the last item, this assignment throws, and the Catch ends the loop. Any
-            ' exception raised inside AddMod also lands there and shows the same success message.
-            Names.SelectedIndex = Names.SelectedIndex + 1
-            AddMod()
-        Catch ex As Exception
+            ' Past the last item, this assignment throws, and the first Catch ends the loop. An
+            ' exception raised inside AddMod lands in the second one.
+            Do
+                Names.SelectedIndex = Names.SelectedIndex + 1
+                AddMod()
+            Loop
+        Catch ex As ArgumentOutOfRangeException
             MsgBox("Mods added to mod list", vbInformation, "Mods added :)")
+            Me.Close()
+        Catch ex As Exception
+            MsgBox("Error :" & ex.Message, MsgBoxStyle.Critical, "Error :(")
             Me.Close()
         End Try
     End Sub

@@ -119,7 +119,7 @@ Public Class Installing
             Exit Sub
         End If
         Try
-            ' With no installed file this throws, and the empty Catch skips saving and closing.
+            ' With no installed file this throws, and the Catch shows the error and closes unsaved.
             ListBox1.SelectedIndex = 0
             ListBox2.SelectedIndex = 0
             My.Computer.FileSystem.CreateDirectory(MainForm.Umiestnenie & "\" & hodnota)
@@ -138,7 +138,9 @@ Public Class Installing
             MyFile.Close()
             Koniec()
         Catch ex As Exception
-
+            hodnota = 0
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
+            Me.Close()
         End Try
     End Sub
     Private Sub Koniec()

@@ -75,7 +75,7 @@ Public Class MainForm
 
         End If
         GTAfolder = My.Computer.FileSystem.ReadAllText(Umiestnenie & "\GTALocation.txt")
-        If My.Computer.FileSystem.FileExists(GTAfolder & "\GTA5.exe") = False And _
+        If Not (My.Computer.FileSystem.FileExists(GTAfolder & "\GTA5.exe") And _
             My.Computer.FileSystem.FileExists(GTAfolder & "\GTAVLauncher.exe") And _
             My.Computer.FileSystem.FileExists(GTAfolder & "\x64a.rpf") And _
             My.Computer.FileSystem.FileExists(GTAfolder & "\x64b.rpf") And _
@@ -83,7 +83,7 @@ Public Class MainForm
             My.Computer.FileSystem.FileExists(GTAfolder & "\x64d.rpf") And _
             My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcompiler_46.dll") And _
             My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcsx_46.dll") And _
-            My.Computer.FileSystem.DirectoryExists(GTAfolder & "\x64") Then
+            My.Computer.FileSystem.DirectoryExists(GTAfolder & "\x64")) Then
             Welcome1Command()
             dva = True
         Else
@@ -103,7 +103,7 @@ Public Class MainForm
                 If (My.Computer.FileSystem.DirectoryExists(GTAfolder)) = False Then
                     Welcome1Command()
                 End If
-                If My.Computer.FileSystem.FileExists(GTAfolder & "\GTA5.exe") = False And _
+                If Not (My.Computer.FileSystem.FileExists(GTAfolder & "\GTA5.exe") And _
                     My.Computer.FileSystem.FileExists(GTAfolder & "\GTAVLauncher.exe") And _
                     My.Computer.FileSystem.FileExists(GTAfolder & "\x64a.rpf") And _
                     My.Computer.FileSystem.FileExists(GTAfolder & "\x64b.rpf") And _
@@ -111,7 +111,7 @@ Public Class MainForm
                     My.Computer.FileSystem.FileExists(GTAfolder & "\x64d.rpf") And _
                     My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcompiler_46.dll") And _
                     My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcsx_46.dll") And _
-                    My.Computer.FileSystem.DirectoryExists(GTAfolder & "\x64") Then
+                    My.Computer.FileSystem.DirectoryExists(GTAfolder & "\x64")) Then
                     Welcome1Command()
                 End If
             Else
@@ -129,7 +129,7 @@ Public Class MainForm
             If (My.Computer.FileSystem.DirectoryExists(GTAfolder)) = False Then
                 Welcome1Command()
             End If
-            If My.Computer.FileSystem.FileExists(GTAfolder & "\GTA5.exe") = False And _
+            If Not (My.Computer.FileSystem.FileExists(GTAfolder & "\GTA5.exe") And _
                 My.Computer.FileSystem.FileExists(GTAfolder & "\GTAVLauncher.exe") And _
                 My.Computer.FileSystem.FileExists(GTAfolder & "\x64a.rpf") And _
                 My.Computer.FileSystem.FileExists(GTAfolder & "\x64b.rpf") And _
@@ -137,7 +137,7 @@ Public Class MainForm
                 My.Computer.FileSystem.FileExists(GTAfolder & "\x64d.rpf") And _
                 My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcompiler_46.dll") And _
                 My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcsx_46.dll") And _
-                My.Computer.FileSystem.DirectoryExists(GTAfolder & "\x64") Then
+                My.Computer.FileSystem.DirectoryExists(GTAfolder & "\x64")) Then
                 Welcome1Command()
             End If
             Timer1.Start()
@@ -446,6 +446,8 @@ Public Class MainForm
         If result = DialogResult.Yes Then
             'Mazanie všetkých modov
             UninstallAll.ShowDialog()
+            ' A new window each time, so the next run reads the mods from folder 1 again.
+            UninstallAll.Dispose()
 
 
         ElseIf result = DialogResult.No Then

@@ -28,6 +28,8 @@ Public Class MusicManager
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
 
+        ' A missing folder is created, as DeleteAllMusic does, so there is a folder to list.
+        dirinfo.Create()
 
         ' Each extension is searched in turn, subfolders included, so the lists come out grouped
         ' as mp3, then wav, then m4a. Both lists must be filled in the same order to keep their

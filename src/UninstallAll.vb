@@ -26,10 +26,15 @@ Public Class UninstallAll
         Windows = Windows.Remove(Windows.Length - 7)
         For Each vec In ListBox1.Items
             Try
-                ' A failed delete is ignored so the remaining files are still tried.
+                ' A file that is not there (a disabled mod's) is skipped; one that stays stops the
+                ' run before the records are wiped.
                 My.Computer.FileSystem.DeleteFile(vec)
             Catch ex As Exception
-
+                If My.Computer.FileSystem.FileExists(vec) Then
+                    MsgBox(ex.Message & vbNewLine & "File: " & vec, MsgBoxStyle.Critical, "Error :(")
+                    Me.Close()
+                    Exit Sub
+                End If
             End Try
         Next
         ' The saved location and licence are moved out before the data folder is wiped, and moved

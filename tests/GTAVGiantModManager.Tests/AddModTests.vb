@@ -7,21 +7,23 @@ Public Class AddModTests
         Expect(Of AddMod)(Sub(f)
                               f.Button2.PerformClick()
                               f.Button2.PerformClick()
-                              f.ListBox2.SelectedIndex = 1
+                              f.Button2.PerformClick()
+                              f.ListBox2.SelectedIndex = 2
                               f.Button3.PerformClick()
                               f.Button3.PerformClick()
                               f.Button2.PerformClick()
                               f.TextBox1.Text = "Mod C"
                               f.Button1.PerformClick()
                           End Sub)
-        For Each name As String In {"a.asi", "b.asi", "c.asi"}
+        Directory.CreateDirectory(Game & "/x")
+        For Each name As String In {"a.asi", "b.asi", "x/a.asi", "c.asi"}
             File.WriteAllText(Game & "/" & name, "")
             ExpectFile(Game & "/" & name)
         Next
         App.MainForm.Button1.PerformClick()
 
-        Assert.Equal({Game & "/c.asi"}, File.ReadAllLines(Data & "/1/Files.txt"))
-        Assert.Equal({"c.asi"}, File.ReadAllLines(Data & "/1/FileNames.txt"))
+        Assert.Equal({Game & "/b.asi", Game & "/c.asi"}, File.ReadAllLines(Data & "/1/Files.txt"))
+        Assert.Equal({"b.asi", "c.asi"}, File.ReadAllLines(Data & "/1/FileNames.txt"))
         Assert.Equal({"Mod C"}, App.MainForm.ListBox1.Items.Cast(Of String)())
     End Sub
 

@@ -4,14 +4,16 @@ Public Class EditTests
     <Fact>
     Public Sub EditModWritesRemovedAddedFilesAndNewName()
         NewWorld()
-        MakeMod(1, "Old", Game & "\drop.asi", Game & "\keep.asi")
+        MakeMod(1, "Old", Game & "\drop.asi", Game & "\keep.asi", Game & "\drop2.asi")
         File.WriteAllText(Game & "/keep.asi", "")
         Directory.CreateDirectory(Data & "/Mods")
         File.WriteAllText(Data & "/Mods/drop.asi", "")
+        File.WriteAllText(Data & "/Mods/drop2.asi", "")
         File.WriteAllText(Root & "/new.asi", "")
         StartProgram()
         Expect(Of EditMod)(Sub(f)
-                               f.ListBox2.SelectedIndex = 0
+                               f.Button3.PerformClick()
+                               f.ListBox2.SelectedIndex = 1
                                f.Button3.PerformClick()
                                f.Button2.PerformClick()
                                f.TextBox1.Text = "New"
@@ -23,8 +25,29 @@ Public Class EditTests
         Assert.Equal("New", File.ReadAllText(Data & "/1/Name.txt"))
         Assert.Equal({Game & "\keep.asi", Root & "/new.asi"}, File.ReadAllLines(Data & "/1/Files.txt"))
         Assert.Equal({"keep.asi", "new.asi"}, File.ReadAllLines(Data & "/1/FileNames.txt"))
-        Assert.False(File.Exists(Data & "/Mods/drop.asi"))
+        Assert.False(File.Exists(Data & "/Mods/drop.asi") OrElse File.Exists(Data & "/Mods/drop2.asi"))
         Assert.Equal({"New"}, App.MainForm.ListBox1.Items.Cast(Of String)())
+    End Sub
+
+    <Fact>
+    Public Sub EditModThatCannotDeleteTheOldRecordSavesNoSecondOne()
+        NewWorld()
+        MakeMod(1, "Old", Game & "\a.asi")
+        StartProgram()
+        Expect(Of EditMod)(Sub(f)
+                               f.TextBox1.Text = "New"
+                               f.Button1.PerformClick()
+                           End Sub)
+        Lock(Data & "/1", True)
+        Try
+            App.MainForm.EditSelectedModToolStripMenuItem.PerformClick()
+        Finally
+            Lock(Data & "/1", False)
+        End Try
+
+        Assert.Equal("Old", File.ReadAllText(Data & "/1/Name.txt"))
+        Assert.False(Directory.Exists(Data & "/2"))
+        Assert.Single(Messages, Function(m) m.StartsWith("Error :(: Error :"))
     End Sub
 
     <Fact>
@@ -56,5 +79,35 @@ Public Class EditTests
         editor.DeleteFileToolStripMenuItem.PerformClick()
         Assert.False(File.Exists(Root & "/copy.txt"))
         Assert.True(File.Exists(Root & "/notes.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub EditorStaysOpenWhenClosingIsCancelledOrTheSaveFails()
+        NewWorld()
+        StartProgram()
+        App.MainForm.EditorToolStripMenuItem.PerformClick()
+        Dim editor As EditorOkno = App.EditorOkno
+        editor.RichTextBox1.Text = "unsaved"
+        Answer = DialogResult.Cancel
+        editor.Close()
+        Assert.True(editor.Visible)
+
+        Directory.CreateDirectory(Root & "/locked")
+        Lock(Root & "/locked", True)
+        Try
+            Answer = DialogResult.Yes
+            ExpectFile(Root & "/locked/notes.txt")
+            editor.Close()
+        Finally
+            Lock(Root & "/locked", False)
+        End Try
+        Assert.True(editor.Visible)
+        Assert.Equal("unsaved", editor.RichTextBox1.Text)
+
+        Answer = DialogResult.No
+        editor.Close()
+        Assert.True(editor.IsDisposed)
+        Assert.Equal(4, Messages.Count)
+        Assert.StartsWith("Error :(", Messages(2))
     End Sub
 End Class

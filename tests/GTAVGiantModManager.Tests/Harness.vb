@@ -14,6 +14,8 @@ Friend Module Harness
     Private Busy As Boolean
     ''' <summary>What went wrong while the harness acted on a window; the test fails with it.</summary>
     Public Failure As Exception
+    ''' <summary>When a test that still waits on a window fails and the windows are closed.</summary>
+    Private Deadline As Date
 
     Public ReadOnly Property App As Global.GTA_V_Giant_Mod_Manager.My.MyProject.MyForms
         Get
@@ -36,6 +38,7 @@ Friend Module Harness
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "PathName", Root & "/Windows")
         Messages.Clear()
         Failure = Nothing
+        Deadline = Date.Now.AddSeconds(60)
         Steps.Clear()
         Answer = DialogResult.Yes
         Ticker.Start()
@@ -46,6 +49,11 @@ Friend Module Harness
     ''' <summary>An error that the program's windows raise while they draw or handle input.</summary>
     Private Sub Caught(sender As Object, e As Threading.ThreadExceptionEventArgs)
         Failure = e.Exception
+    End Sub
+
+    ''' <summary>Makes a folder immutable (chattr +i), so nothing in it can be deleted or added, or undoes it.</summary>
+    Public Sub Lock(folder As String, locked As Boolean)
+        Process.Start("chattr", If(locked, "+i", "-i") & " """ & folder & """").WaitForExit()
     End Sub
 
     Public Sub CopyGame(from As String, target As String)
@@ -108,6 +116,12 @@ Friend Module Harness
 
     Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
         If Busy Then Exit Sub
+        If Date.Now > Deadline AndAlso Failure Is Nothing Then
+            Failure = New TimeoutException("A window the program showed did not close.")
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                f.Close()
+            Next
+        End If
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then

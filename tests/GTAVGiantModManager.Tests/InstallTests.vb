@@ -44,4 +44,26 @@ Public Class InstallTests
         Assert.True(File.Exists(Root & "/main.asi"))
         Assert.False(File.Exists(Game & "/main.asi") OrElse Directory.Exists(Data & "/1"))
     End Sub
+
+    <Fact>
+    Public Sub InstallThatMovesNoFileShowsTheErrorAndRecordsNothing()
+        NewWorld()
+        StartProgram()
+        File.WriteAllText(Root & "/main.asi", "new")
+        File.WriteAllText(Game & "/main.asi", "old")
+        Expect(Of InstallMods)(Sub(f)
+                                   f.Button1.PerformClick()
+                                   f.TextBox1.Text = "Pack"
+                                   f.Button7.PerformClick()
+                               End Sub)
+        ExpectFile(Root & "/main.asi")
+        App.MainForm.InstallToolStripMenuItem.PerformClick()
+
+        Assert.Equal(2, Messages.Count)
+        Assert.EndsWith("File: main.asi", Messages(0))
+        Assert.StartsWith("Error :(", Messages(1))
+        Assert.Equal("old", File.ReadAllText(Game & "/main.asi"))
+        Assert.False(Directory.Exists(Data & "/1"))
+        Assert.Empty(App.MainForm.ListBox1.Items)
+    End Sub
 End Class

@@ -93,6 +93,27 @@ Public Class ModListTests
     End Sub
 
     <Fact>
+    Public Sub DisableAllAndEnableAllStopAtAModWithoutItsNameList()
+        NewWorld()
+        For Each name As String In {"A", "B", "C"}
+            MakeMod(Asc(name) - 64, name, Game & "\" & name & ".asi")
+            File.WriteAllText(Game & "/" & name & ".asi", "")
+        Next
+        File.Delete(Data & "/2/FileNames.txt")
+        StartProgram()
+
+        Main.DisableAllModsToolStripMenuItem.PerformClick()
+        Assert.True({"A", "B", "C"}.All(Function(n) File.Exists(Game & "/" & n & ".asi")))
+        Directory.CreateDirectory(Data & "/Mods")
+        File.Move(Game & "/A.asi", Data & "/Mods/A.asi")
+        Main.EnableAllModsToolStripMenuItem.PerformClick()
+
+        Assert.True(File.Exists(Data & "/Mods/A.asi"))
+        Assert.Equal(2, Messages.Count)
+        Assert.All(Messages, Sub(m) Assert.StartsWith("Error :(", m))
+    End Sub
+
+    <Fact>
     Public Sub RefreshListShowsAModFolderMadeOnDisk()
         NewWorld()
         StartProgram()
@@ -138,5 +159,28 @@ Public Class ModListTests
         Assert.Equal({"GTALocation.txt", "License.txt", "Mods"}, Directory.GetFileSystemEntries(Data).Select(AddressOf Path.GetFileName).OrderBy(Function(n) n, StringComparer.Ordinal))
         Assert.Empty(Directory.GetFileSystemEntries(Data & "/Mods"))
         Assert.Empty(Main.ListBox1.Items)
+    End Sub
+
+    <Fact>
+    Public Sub UninstallAllThatCannotDeleteAFileKeepsTheRecordsUntilItIsRunAgain()
+        NewWorld()
+        MakeMod(1, "A", Game & "\Scripts\a.asi")
+        Directory.CreateDirectory(Game & "/Scripts")
+        File.WriteAllText(Game & "/Scripts/a.asi", "")
+        StartProgram()
+        Lock(Game & "/Scripts", True)
+        Try
+            Main.UninstallAllModsToolStripMenuItem1.PerformClick()
+        Finally
+            Lock(Game & "/Scripts", False)
+        End Try
+        Assert.True(File.Exists(Game & "/Scripts/a.asi"))
+        Assert.Equal("A", File.ReadAllText(Data & "/1/Name.txt"))
+        Assert.EndsWith("File: " & Game & "\Scripts\a.asi", Messages.Last())
+
+        Main.UninstallAllModsToolStripMenuItem1.PerformClick()
+
+        Assert.False(File.Exists(Game & "/Scripts/a.asi") OrElse Directory.Exists(Data & "/1"))
+        Assert.Equal("Mods uninstalled: All mods uninstalled", Messages.Last())
     End Sub
 End Class

@@ -17,12 +17,13 @@ Public Class MusicTests
     Public Sub MusicManagerListsAddsAndDeletesSongs()
         NewWorld()
         StartProgram()
-        Directory.CreateDirectory(Music)
+        App.MainForm.MusicManagerToolStripMenuItem.PerformClick()
+        Dim manager As MusicManager = App.MusicManager
+        Assert.Empty(manager.ListBox2.Items)
         File.WriteAllText(Music & "/a.mp3", "")
         File.WriteAllText(Music & "/b.wav", "")
         File.WriteAllText(Root & "/c.m4a", "")
-        App.MainForm.MusicManagerToolStripMenuItem.PerformClick()
-        Dim manager As MusicManager = App.MusicManager
+        manager.RefreshListToolStripMenuItem.PerformClick()
         Assert.Equal({"a.mp3", "b.wav"}, manager.ListBox2.Items.Cast(Of String)())
 
         ExpectFile(Root & "/c.m4a")

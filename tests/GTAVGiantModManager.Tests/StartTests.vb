@@ -17,4 +17,22 @@ Public Class StartTests
         Assert.Equal("Trainer", App.MainForm.Label2.Text)
         Assert.Equal("Enabled", App.MainForm.Label4.Text)
     End Sub
+
+    <Fact>
+    Public Sub SavedFolderWithoutTheGameIsAskedForAgain()
+        NewWorld()
+        StartProgram()
+        File.WriteAllText(Data & "/GTALocation.txt", Root)
+        App.MainForm = Nothing
+        Expect(Of Welcome1)(Sub(w)
+                                Assert.False(w.Button1.Enabled)
+                                w.RichTextBox1.Text = Game
+                                w.Button1.PerformClick()
+                            End Sub)
+
+        App.MainForm.Show()
+
+        Assert.Equal(Game, App.MainForm.GTAfolder)
+        Assert.Equal(Game, File.ReadAllText(Data & "/GTALocation.txt").TrimStart(ChrW(&HFEFF)))
+    End Sub
 End Class

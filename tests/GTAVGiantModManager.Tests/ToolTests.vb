@@ -71,12 +71,33 @@ Public Class ToolTests
                                 f.Names.SelectedIndex = 1
                                 f.Button3.PerformClick()
                                 Assert.Equal({"trainer.asi", "menu.dll"}, f.Names.Items.Cast(Of String)())
+                                f.Button3.PerformClick()
+                                f.Names.SelectedIndex = -1
+                                f.Button3.PerformClick()
                                 f.Button2.PerformClick()
                             End Sub)
         App.MainForm.FindModsAutomaticallyToolStripMenuItem.PerformClick()
 
-        Assert.Equal("cars.lua", File.ReadAllText(Data & "/1/Name.txt"))
-        Assert.False(Directory.Exists(Data & "/2"))
+        Assert.Equal({"cars.lua", "trainer.asi", "menu.dll"}, {1, 2, 3}.Select(Function(i) File.ReadAllText(Data & "/" & i & "/Name.txt")))
+        Assert.Equal(Game & "/menu.dll", File.ReadAllText(Data & "/3/Files.txt"))
+        Assert.False(Directory.Exists(Data & "/4"))
+    End Sub
+
+    <Fact>
+    Public Sub FindModsAddAllRecordsHundredsOfResults()
+        NewWorld()
+        StartProgram()
+        For i As Integer = 1 To 250
+            File.WriteAllText(Game & "/" & i & ".xml", "")
+        Next
+        Expect(Of FindMods)(Sub(f)
+                                f.Button1.PerformClick()
+                                f.Button4.PerformClick()
+                            End Sub)
+        App.MainForm.FindModsAutomaticallyToolStripMenuItem.PerformClick()
+
+        Assert.Equal(250, App.MainForm.ListBox1.Items.Count)
+        Assert.Equal({"Mods added :): Mods added to mod list"}, Messages)
     End Sub
 
     <Fact>
@@ -124,6 +145,18 @@ Public Class ToolTests
         Assert.Equal("log text", App.EditorOkno.RichTextBox1.Text)
         Assert.False(File.Exists(Data & "/Otvoriť.txt"))
         Assert.True(File.Exists(Game & "/script.log"))
+
+        App.EditorOkno.Close()
+        Expect(Of CleanLOGfiles)(Sub(f)
+                                     File.Delete(Game & "/script.log")
+                                     f.Button2.PerformClick()
+                                     f.Button3.PerformClick()
+                                 End Sub)
+        App.MainForm.DeleteAllLogFilesToolStripMenuItem.PerformClick()
+
+        Assert.EndsWith(": Unable to open file", Messages.Single())
+        Assert.False(File.Exists(Data & "/Otvoriť.txt"))
+        Assert.Equal("", App.EditorOkno.RichTextBox1.Text)
     End Sub
 
     <Fact>
