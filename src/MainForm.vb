@@ -75,15 +75,7 @@ Public Class MainForm
 
         End If
         GTAfolder = My.Computer.FileSystem.ReadAllText(Umiestnenie & "\GTALocation.txt")
-        If Not (My.Computer.FileSystem.FileExists(GTAfolder & "\GTA5.exe") And _
-            My.Computer.FileSystem.FileExists(GTAfolder & "\GTAVLauncher.exe") And _
-            My.Computer.FileSystem.FileExists(GTAfolder & "\x64a.rpf") And _
-            My.Computer.FileSystem.FileExists(GTAfolder & "\x64b.rpf") And _
-            My.Computer.FileSystem.FileExists(GTAfolder & "\x64c.rpf") And _
-            My.Computer.FileSystem.FileExists(GTAfolder & "\x64d.rpf") And _
-            My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcompiler_46.dll") And _
-            My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcsx_46.dll") And _
-            My.Computer.FileSystem.DirectoryExists(GTAfolder & "\x64")) Then
+        If Not Welcome1.HraNájdená(GTAfolder) Then
             Welcome1Command()
             dva = True
         Else
@@ -103,15 +95,7 @@ Public Class MainForm
                 If (My.Computer.FileSystem.DirectoryExists(GTAfolder)) = False Then
                     Welcome1Command()
                 End If
-                If Not (My.Computer.FileSystem.FileExists(GTAfolder & "\GTA5.exe") And _
-                    My.Computer.FileSystem.FileExists(GTAfolder & "\GTAVLauncher.exe") And _
-                    My.Computer.FileSystem.FileExists(GTAfolder & "\x64a.rpf") And _
-                    My.Computer.FileSystem.FileExists(GTAfolder & "\x64b.rpf") And _
-                    My.Computer.FileSystem.FileExists(GTAfolder & "\x64c.rpf") And _
-                    My.Computer.FileSystem.FileExists(GTAfolder & "\x64d.rpf") And _
-                    My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcompiler_46.dll") And _
-                    My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcsx_46.dll") And _
-                    My.Computer.FileSystem.DirectoryExists(GTAfolder & "\x64")) Then
+                If Not Welcome1.HraNájdená(GTAfolder) Then
                     Welcome1Command()
                 End If
             Else
@@ -129,15 +113,7 @@ Public Class MainForm
             If (My.Computer.FileSystem.DirectoryExists(GTAfolder)) = False Then
                 Welcome1Command()
             End If
-            If Not (My.Computer.FileSystem.FileExists(GTAfolder & "\GTA5.exe") And _
-                My.Computer.FileSystem.FileExists(GTAfolder & "\GTAVLauncher.exe") And _
-                My.Computer.FileSystem.FileExists(GTAfolder & "\x64a.rpf") And _
-                My.Computer.FileSystem.FileExists(GTAfolder & "\x64b.rpf") And _
-                My.Computer.FileSystem.FileExists(GTAfolder & "\x64c.rpf") And _
-                My.Computer.FileSystem.FileExists(GTAfolder & "\x64d.rpf") And _
-                My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcompiler_46.dll") And _
-                My.Computer.FileSystem.FileExists(GTAfolder & "\d3dcsx_46.dll") And _
-                My.Computer.FileSystem.DirectoryExists(GTAfolder & "\x64")) Then
+            If Not Welcome1.HraNájdená(GTAfolder) Then
                 Welcome1Command()
             End If
             Timer1.Start()

@@ -28,7 +28,7 @@ Public Class Welcome1
 
     ''' <summary>
     ''' True when the folder holds every listed game file and the x64 folder. Settings checks a
-    ''' new location the same way.
+    ''' new location the same way, and MainForm the saved one.
     ''' </summary>
     Friend Shared Function HraNájdená(Cesta As String) As Boolean
         Return My.Computer.FileSystem.FileExists(Cesta & "\GTA5.exe") And My.Computer.FileSystem.FileExists(Cesta & "\GTAVLauncher.exe") And My.Computer.FileSystem.FileExists(Cesta & "\x64a.rpf") And My.Computer.FileSystem.FileExists(Cesta & "\x64b.rpf") And My.Computer.FileSystem.FileExists(Cesta & "\x64c.rpf") And My.Computer.FileSystem.FileExists(Cesta & "\x64d.rpf") And My.Computer.FileSystem.FileExists(Cesta & "\d3dcompiler_46.dll") And My.Computer.FileSystem.FileExists(Cesta & "\d3dcsx_46.dll") And My.Computer.FileSystem.DirectoryExists(Cesta & "\x64")
