@@ -32,12 +32,12 @@ Public Class EnableAllMods
                         Working()
                         Exit Try
                     Catch ex2 As Exception
-                        MsgBox(ex2.Message, 16, "Error :(")
+                        MsgBox(ex2.Message, MsgBoxStyle.Critical, "Error :(")
                         Working()
                     End Try
                     Exit Sub
                 End If
-                MsgBox("File exisat", 16, "Error :(")
+                MsgBox("File exisat", MsgBoxStyle.Critical, "Error :(")
                 Working()
             End Try
         Else
@@ -86,7 +86,7 @@ Public Class EnableAllMods
             ' A mod whose list files cannot be read stops the run before any file is moved.
             Timer1.Stop()
             BigError()
-            MsgBox(ex.Message, 16, "Error :(")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
         End Try
     End Sub
 

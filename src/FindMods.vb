@@ -86,9 +86,9 @@ Public Class FindMods
         CheckBox2.Visible = False
         CheckBox4.Visible = False
         Button1.Visible = False
-        ' This matches the designer's MaximumSize, so the results layout fits. The Load handler
-        ' shrinks the form back to MinimumSize.
-        Me.Size = New Size(434, 238)
+        ' The results layout fits the largest size. The Load handler shrinks the form back to
+        ' MinimumSize.
+        Me.Size = Me.MaximumSize
         Label2.Visible = True
 
         Label2.Text = "Found: " & Names.Items.Count
@@ -106,7 +106,7 @@ Public Class FindMods
 
         Names.Items.Clear()
         FileLocation.Items.Clear()
-        Me.Size = New Size(136, 183)
+        Me.Size = Me.MinimumSize
         Button3.Visible = False
         Button4.Visible = False
         Names.Visible = False

@@ -243,8 +243,8 @@ Public Class MainForm
             End Try
         End If
 
-        ' Style 3 Or 48 gives Yes/No/Cancel with a warning icon. No and Cancel change nothing.
-        Dim result As DialogResult = MsgBox("Are you sure you want to delete mod " & ListBox1.SelectedItem & " from mod list? (If is mod disabled the mod files will be deleted)", 3 Or 48, "Uložiť zmeny ?")
+        ' No and Cancel change nothing.
+        Dim result As DialogResult = MsgBox("Are you sure you want to delete mod " & ListBox1.SelectedItem & " from mod list? (If is mod disabled the mod files will be deleted)", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation, "Uložiť zmeny ?")
         If result = DialogResult.Yes Then
             ListBox2.SelectedIndex = -1
             ' Button3.Text is used here as the mod's state. "Enable mod" means the mod is
@@ -324,7 +324,7 @@ Public Class MainForm
             Process.Start(GTAfolder & "\GTAVLauncher.exe")
             End
         Catch ex As Exception
-            MsgBox("Error: " & ex.Message, 16, "Error :(")
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Error :(")
         End Try
 
     End Sub
@@ -346,7 +346,7 @@ Public Class MainForm
         My.Computer.FileSystem.DeleteDirectory(Umiestnenie & "\" & ListBox1.SelectedIndex + 1, FileIO.DeleteDirectoryOption.DeleteAllContents)
         Hodnota1 = ListBox1.SelectedIndex + 1
         Zarovnanie()
-        MsgBox("Mod uninstalled", 64, "Uninstall mod")
+        MsgBox("Mod uninstalled", MsgBoxStyle.Information, "Uninstall mod")
     End Sub
     Private Sub FindModsAutomaticallyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindModsAutomaticallyToolStripMenuItem.Click
         FindMods.ShowDialog()
@@ -414,11 +414,11 @@ Public Class MainForm
 
     Private Sub UninstallAllModsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UninstallAllModsToolStripMenuItem1.Click
         If ListBox1.Items.Count = 0 Then
-            MsgBox("You do not have any mods installed", 64, "Uninstall mod")
+            MsgBox("You do not have any mods installed", MsgBoxStyle.Information, "Uninstall mod")
             Exit Sub
         End If
 
-        Dim result As DialogResult = MsgBox("Are you sure you want to uninstall ALL mods from GTA? (uninstalled will be only files that you added to program, files created by mods will not be deleted, Program may stop working)", 3 Or 48, "Uložiť zmeny ?")
+        Dim result As DialogResult = MsgBox("Are you sure you want to uninstall ALL mods from GTA? (uninstalled will be only files that you added to program, files created by mods will not be deleted, Program may stop working)", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation, "Uložiť zmeny ?")
         If result = DialogResult.Yes Then
             'Mazanie všetkých modov
             UninstallAll.ShowDialog()
@@ -435,7 +435,7 @@ Public Class MainForm
 
     Private Sub EditSelectedModToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditSelectedModToolStripMenuItem.Click
         If ListBox1.Items.Count = 0 Then
-            MsgBox("You do not have any mods installed", 64, "Edit mod")
+            MsgBox("You do not have any mods installed", MsgBoxStyle.Information, "Edit mod")
             Exit Sub
         End If
         If ListBox1.SelectedIndex = -1 Then
@@ -443,7 +443,7 @@ Public Class MainForm
                 ListBox1.SelectedIndex() = 0
                 EditMod.ShowDialog()
             Catch
-                MsgBox("Unknown error", 16, "Error :(")
+                MsgBox("Unknown error", MsgBoxStyle.Critical, "Error :(")
             End Try
 
         Else
@@ -465,7 +465,7 @@ Public Class MainForm
 
     Private Sub UninstallSelectedModToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UninstallSelectedModToolStripMenuItem1.Click
         If ListBox1.Items.Count = 0 Then
-            MsgBox("You do not have any installed mods", 64, "Uninstall mod")
+            MsgBox("You do not have any installed mods", MsgBoxStyle.Information, "Uninstall mod")
             Exit Sub
         End If
         If ListBox1.SelectedIndex = -1 Then
@@ -475,7 +475,7 @@ Public Class MainForm
             End Try
         End If
 
-        Dim result As DialogResult = MsgBox("Are you sure you want to uninstall mod " & ListBox1.SelectedItem & " from GTA? (uninstalled will be only files that you added to program)", 3 Or 48, "Uložiť zmeny ?")
+        Dim result As DialogResult = MsgBox("Are you sure you want to uninstall mod " & ListBox1.SelectedItem & " from GTA? (uninstalled will be only files that you added to program)", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation, "Uložiť zmeny ?")
         If result = DialogResult.Yes Then
             ListBox2.SelectedIndex = -1
             ' An enabled mod's game files are deleted directly. A disabled mod is first put
@@ -517,7 +517,7 @@ Public Class MainForm
         Try
             Process.Start(GTAfolder & "\PlayGTAV.exe")
         Catch ex As Exception
-            MsgBox(ex.Message, 16, "Error :(")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
         End Try
 
     End Sub
@@ -528,7 +528,7 @@ Public Class MainForm
             ' throws and the message is shown.
             Process.Start("steam://rungameid/271590")
         Catch ex As Exception
-            MsgBox(ex.Message, 16, "Error :(")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
         End Try
     End Sub
 

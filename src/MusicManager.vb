@@ -136,7 +136,7 @@ Public Class MusicManager
 
     Private Sub DeleteAllMusic()
         Dim txt As DialogResult
-        txt = MsgBox("Delete all music?", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Delete music?")
+        txt = MsgBox("Delete all music?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, "Delete music?")
         If txt = Windows.Forms.DialogResult.Yes Then
             If My.Computer.FileSystem.DirectoryExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Rockstar Games\GTA V\User Music") Then
                 Try
