@@ -16,7 +16,6 @@ Public Class AddMod
             For i = 0 To ListBox1.Items.Count - 1
                 writer.WriteLine(ListBox1.Items.Item(i))
             Next
-            i = 0
             Dim writer1 As New StreamWriter(MainForm.Umiestnenie & "\" & Hodnota & "\FileNames.txt")
             For i = 0 To ListBox1.Items.Count - 1
                 writer1.WriteLine(ListBox2.Items.Item(i))

@@ -1,6 +1,5 @@
 Public Class DisableAllMods
     Dim Hodnota As Integer = 0
-    Dim CountModFiles As Integer
     Dim Obr As Integer = 1
     Private Sub DisableAllMods_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' -1 makes the first tick select mod 0.
@@ -67,15 +66,14 @@ Public Class DisableAllMods
             ' Stepping past the last mod throws, and the Catch below then starts the moves, so the
             ' exception is how reading ends. Index 0 reads folder "1\", index 1 reads "2\".
             MainForm.ListBox1.SelectedIndex = MainForm.ListBox1.SelectedIndex + 1
-            Dim sr As System.IO.StreamReader = New System.IO.StreamReader(MainForm.Umiestnenie & "\" & CStr(MainForm.ListBox1.SelectedIndex + 1) & "\" & "Files.txt")
+            Dim sr As System.IO.StreamReader = New System.IO.StreamReader(MainForm.Umiestnenie & "\" & MainForm.ListBox1.SelectedIndex + 1 & "\" & "Files.txt")
             Do While sr.Peek() > -1
                 Files.Items.Add(sr.ReadLine())
             Loop
             sr.Close()
-            CountModFiles = Files.Items.Count
 
             ' Načítanie do FileNames
-            Dim sr1 As System.IO.StreamReader = New System.IO.StreamReader(MainForm.Umiestnenie & "\" & CStr(MainForm.ListBox1.SelectedIndex + 1) & "\" & "FileNames.txt")
+            Dim sr1 As System.IO.StreamReader = New System.IO.StreamReader(MainForm.Umiestnenie & "\" & MainForm.ListBox1.SelectedIndex + 1 & "\" & "FileNames.txt")
             Do While sr1.Peek() > -1
                 FileNames.Items.Add(sr1.ReadLine())
             Loop

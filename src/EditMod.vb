@@ -799,7 +799,6 @@ Public Class EditMod
 
         ' Resets the counter so the next save searches from folder 1 again.
         Hodnota = 0
-        ja = 0
 
         Me.Close()
 

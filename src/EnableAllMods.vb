@@ -1,6 +1,5 @@
 Public Class EnableAllMods
     Dim Hodnota As Integer = 0
-    Dim CountModFiles As Integer
     Dim Obr As Integer = 1
 
     Private Sub BigError()
@@ -78,7 +77,6 @@ Public Class EnableAllMods
             ' Collection ends here. Stepping SelectedIndex past the last mod throws, and that
             ' starts the moves.
             Timer1.Stop()
-            CountModFiles = Files.Items.Count
             Hodnota = 0
             Working()
             Exit Sub

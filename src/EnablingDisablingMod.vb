@@ -1,9 +1,6 @@
 Public Class EnablingDisablingMod
-    Dim CountModFiles As Integer = 0
     Dim Hodnota As Integer = 0
 
-    Dim enabling As Boolean = False
-    Dim MojString As String
     Private Sub EnablingDisablingMod_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Files.Items.Clear()
         FileNames.Items.Clear()
@@ -14,7 +11,6 @@ Public Class EnablingDisablingMod
             Files.Items.Add(OtvorNaCitanie.ReadLine)
         End While
         OtvorNaCitanie.Close()
-        CountModFiles = Files.Items.Count
 
         Dim OtvorNaCitanie2 = New System.IO.StreamReader(MainForm.Umiestnenie & "\" & MainForm.ListBox1.SelectedIndex + 1 & "\FileNames.txt")
         While OtvorNaCitanie2.Peek > -1
@@ -46,11 +42,9 @@ Public Class EnablingDisablingMod
                 Disablingac()
 
             Catch ex As Exception
-                MojString = ex.Message()
-
                 ' Only this exact message text leads to deleting the stored copy and retrying; any
                 ' other failure is shown and the next file is tried.
-                If MojString = "The file exists." & vbNewLine Then
+                If ex.Message = "The file exists." & vbNewLine Then
                     Try
                         My.Computer.FileSystem.DeleteFile(MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem)
                         Try
@@ -94,7 +88,7 @@ Public Class EnablingDisablingMod
                 My.Computer.FileSystem.MoveFile(MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem, Files.SelectedItem)
                 Enablingac()
             Catch ex As Exception
-                If ex.Message() = "The file exists." & vbNewLine Then
+                If ex.Message = "The file exists." & vbNewLine Then
                     My.Computer.FileSystem.DeleteFile(Files.SelectedItem)
                     Try
                         My.Computer.FileSystem.MoveFile(MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem, Files.SelectedItem)
@@ -124,10 +118,8 @@ Public Class EnablingDisablingMod
         ' moves begin.
         Timer1.Stop()
         If MainForm.Button3.Text = "Enable mod" Then
-            enabling = True
             Enablingac()
         Else
-            enabling = False
             Disablingac()
         End If
     End Sub

@@ -1,8 +1,7 @@
 Imports System.IO
 Public Class FindMods
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim Umiestnenie As String = MainForm.GTAfolder
-        Dim reqDirInfo As New DirectoryInfo(Umiestnenie)
+        Dim reqDirInfo As New DirectoryInfo(MainForm.GTAfolder)
 
         If CheckBox1.Checked = True Then
             ' file search with filter

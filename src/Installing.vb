@@ -129,7 +129,6 @@ Public Class Installing
             For hodnota1 = 0 To ListBox2.Items.Count - 1
                 MyFile.WriteLine(ListBox2.Items.Item(hodnota1))
             Next
-            hodnota1 = 0
             Dim MyFile1 As New System.IO.StreamWriter(MainForm.Umiestnenie & "\" & hodnota & "\Files.txt")
             For hodnota1 = 0 To ListBox1.Items.Count - 1
                 MyFile1.WriteLine(ListBox1.Items.Item(hodnota1))

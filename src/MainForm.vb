@@ -152,7 +152,7 @@ Public Class MainForm
     Private Sub Done()
 
         Try
-            ListBox1.SelectedIndex() = 0
+            ListBox1.SelectedIndex = 0
         Catch ex As Exception
 
         End Try
@@ -182,10 +182,10 @@ Public Class MainForm
                 ListBox2.Items.Add(files.ReadLine())
             Loop
             files.Close()
-            ListBox2.SelectedIndex() = 0
+            ListBox2.SelectedIndex = 0
 
             If My.Computer.FileSystem.FileExists(ListBox2.SelectedItem) = False Then
-                ListBox2.SelectedIndex() = 0
+                ListBox2.SelectedIndex = 0
                 Label4.Text = "Disabled"
                 Button3.Text = "Enable mod"
                 Button3.Enabled = True
@@ -208,7 +208,7 @@ Public Class MainForm
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If ListBox1.SelectedIndex = -1 Then
             Try
-                ListBox1.SelectedIndex() = 0
+                ListBox1.SelectedIndex = 0
                 EnablingDisablingMod.ShowDialog()
             Catch ex As Exception
             End Try
@@ -396,7 +396,7 @@ Public Class MainForm
     ''' </summary>
     Private Sub ShortText()
         If Label2.Text.Length > 20 Then
-            Label2.Text = Label2.Text.Remove((Label2.Text.Length.ToString) - 1, 1)
+            Label2.Text = Label2.Text.Remove(Label2.Text.Length - 1, 1)
             ShortText()
 
         Else
@@ -440,7 +440,7 @@ Public Class MainForm
         End If
         If ListBox1.SelectedIndex = -1 Then
             Try
-                ListBox1.SelectedIndex() = 0
+                ListBox1.SelectedIndex = 0
                 EditMod.ShowDialog()
             Catch
                 MsgBox("Unknown error", MsgBoxStyle.Critical, "Error :(")

@@ -17,7 +17,7 @@ Public Class MusicManager
     ''' ListBox2. Mirroring the selection lets DeleteSelectedSong read the path from ListBox1.
     ''' </summary>
     Private Sub ListBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox2.SelectedIndexChanged
-        ListBox1.SelectedIndex() = ListBox2.SelectedIndex
+        ListBox1.SelectedIndex = ListBox2.SelectedIndex
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs)
