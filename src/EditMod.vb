@@ -23,9 +23,9 @@ Public Class EditMod
         Try
             ' Duplicates are matched by file name only. A file with the same name from a different
             ' folder counts as already added.
-            For Each Zalohovacie As Object In ListBox2.Items
+            For Each Polozka As Object In ListBox2.Items
 
-                If Zalohovacie = Opener.SafeFileName Then
+                If Polozka = Opener.SafeFileName Then
                     MsgBox("This file is already added", MsgBoxStyle.Information, "Add file")
                     Hodnota1 = True
                 End If
@@ -773,25 +773,25 @@ Public Class EditMod
 
         ' Files.txt holds one full path per line, and FileNames.txt holds the matching names in
         ' the same order. EditMod_Load reads them back line by line into the same two lists.
-        Dim appr As New StreamWriter(MainForm.Umiestnenie & "\" & Hodnota & "\Files.txt")
-        Dim ja As Integer
+        Dim writer As New StreamWriter(MainForm.Umiestnenie & "\" & Hodnota & "\Files.txt")
+        Dim i As Integer
 
-        For ja = 0 To ListBox1.Items.Count - 1
-            appr.WriteLine(ListBox1.Items(ja))
+        For i = 0 To ListBox1.Items.Count - 1
+            writer.WriteLine(ListBox1.Items(i))
 
         Next
 
-        Dim appr2 As New StreamWriter(MainForm.Umiestnenie & "\" & Hodnota & "\FileNames.txt")
+        Dim writer1 As New StreamWriter(MainForm.Umiestnenie & "\" & Hodnota & "\FileNames.txt")
 
         ' Loops over ListBox1's count while writing ListBox2's items. This relies on both lists
         ' holding the same number of entries.
-        For ja = 0 To ListBox1.Items.Count - 1
-            appr2.WriteLine(ListBox2.Items(ja))
+        For i = 0 To ListBox1.Items.Count - 1
+            writer1.WriteLine(ListBox2.Items(i))
 
         Next
 
-        appr2.Close()
-        appr.Close()
+        writer1.Close()
+        writer.Close()
 
         ' The folder was just created, so appending writes a new Name.txt. The name is written
         ' without a trailing newline, and ReadAllText on load returns it unchanged.
@@ -831,9 +831,9 @@ Public Class EditMod
         ' ListBox3 holds names removed during this session. Their copies under the Mods subfolder
         ' are deleted here. A failed delete, such as for a file that is not there, is skipped so
         ' the rest still run.
-        For Each Zalohovacie As Object In ListBox3.Items
+        For Each Polozka As Object In ListBox3.Items
             Try
-                My.Computer.FileSystem.DeleteFile(MainForm.Umiestnenie & "\Mods\" & Zalohovacie)
+                My.Computer.FileSystem.DeleteFile(MainForm.Umiestnenie & "\Mods\" & Polozka)
             Catch ex As Exception
 
             End Try

@@ -8,7 +8,7 @@ Public Class EditorOkno
     ''' True after any text change since the last open, load or save; the closing prompt depends on
     ''' it.
     ''' </summary>
-    Dim Zmney As Boolean = False
+    Dim Zmeny As Boolean = False
     ''' <summary>
     ''' One dialog serves both font and background colour, so each opens on the colour last picked
     ''' in either.
@@ -26,9 +26,9 @@ Public Class EditorOkno
             Try
                 RichTextBox1.Clear()
                 RichTextBox1.Text = My.Computer.FileSystem.ReadAllText(dialog.FileName)
-                ' Setting Text above raises TextChanged, which sets Zmney; it must be cleared
+                ' Setting Text above raises TextChanged, which sets Zmeny; it must be cleared
                 ' after the load, not before.
-                Zmney = False
+                Zmeny = False
                 Súbor = dialog.FileName
             Catch ex As Exception
                 MsgBox("Unable to open file")
@@ -112,7 +112,7 @@ Public Class EditorOkno
                         ' PlainText writes the text only, not RTF markup.
                         RichTextBox1.SaveFile(Súbor, RichTextBoxStreamType.PlainText)
                         MsgBox("File saved", MsgBoxStyle.Information, "File saved")
-                        Zmney = False
+                        Zmeny = False
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
                     End Try
@@ -124,7 +124,7 @@ Public Class EditorOkno
                 Try
                     RichTextBox1.SaveFile(Súbor, RichTextBoxStreamType.PlainText)
                     MsgBox("File saved", MsgBoxStyle.Information, "File saved")
-                    Zmney = False
+                    Zmeny = False
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
                 End Try
@@ -147,7 +147,7 @@ Public Class EditorOkno
             Try
                 RichTextBox1.SaveFile(dialog.FileName, RichTextBoxStreamType.PlainText)
                 MsgBox("File saved", MsgBoxStyle.Information, "File saved")
-                Zmney = False
+                Zmeny = False
                 Súbor = dialog.FileName
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
@@ -167,7 +167,7 @@ Public Class EditorOkno
                     ' Súbor keeps the deleted path, so a later Save writes to it again without an
                     ' overwrite prompt.
                     RichTextBox1.Clear()
-                    Zmney = False
+                    Zmeny = False
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
                 End Try
@@ -185,15 +185,15 @@ Public Class EditorOkno
     End Sub
 
     Private Sub EditorOkno_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If Zmney = True Then
+        If Zmeny = True Then
             ' Changed but empty text closes without a prompt; the jump skips every dialog.
             If RichTextBox1.Text = "" Then GoTo Zavri
             If Súbor = "" Then
                 Dim dialog As DialogResult = MsgBox("Save file?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, "Save file?")
                 If dialog = Windows.Forms.DialogResult.Yes Then
-                    ' A cancelled or failed save leaves Zmney set and keeps the editor open.
+                    ' A cancelled or failed save leaves Zmeny set and keeps the editor open.
                     UložiťAko()
-                    e.Cancel = Zmney
+                    e.Cancel = Zmeny
                 ElseIf dialog = Windows.Forms.DialogResult.No Then
                     Exit Sub
                 Else
@@ -202,7 +202,7 @@ Public Class EditorOkno
             Else
                 Dim dialog As DialogResult = MsgBox("Save file?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, "Save file?")
                 If dialog = Windows.Forms.DialogResult.Yes Then
-                    ' Changes are saved to the same path as the Save menu, but Zmney is not reset
+                    ' Changes are saved to the same path as the Save menu, but Zmeny is not reset
                     ' because the form is closing.
                     If My.Computer.FileSystem.FileExists(Súbor) Then
                         Dim dialogik As DialogResult = MsgBox("File " + Súbor + " exist. Would you like to replace it?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, "File exist")
@@ -256,7 +256,7 @@ Zavri:
                         My.Computer.FileSystem.DeleteFile(Súbor)
                         RichTextBox1.SaveFile(Súbor, RichTextBoxStreamType.PlainText)
                         MsgBox("File saved", MsgBoxStyle.Information, "File saved")
-                        Zmney = False
+                        Zmeny = False
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
                     End Try
@@ -268,7 +268,7 @@ Zavri:
                 Try
                     RichTextBox1.SaveFile(Súbor, RichTextBoxStreamType.PlainText)
                     MsgBox("File saved", MsgBoxStyle.Information, "File saved")
-                    Zmney = False
+                    Zmeny = False
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
                 End Try
@@ -277,7 +277,7 @@ Zavri:
     End Sub
 
     Private Sub RichTextBox1_TextChanged(sender As Object, e As EventArgs) Handles RichTextBox1.TextChanged
-        Zmney = True
+        Zmeny = True
     End Sub
 
     Private Sub EditorOkno_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -293,7 +293,7 @@ Zavri:
             End Try
             My.Computer.FileSystem.DeleteFile(MainForm.Umiestnenie + "\Otvoriť.txt")
             ' Cleared after the Text assignment for the same reason as in the Open handler.
-            Zmney = False
+            Zmeny = False
         End If
         ' Saved font and colours are applied on every load, after any file text.
         RichTextBox1.BackColor = My.Settings.BackColor

@@ -26,7 +26,7 @@ Public Class EnablingDisablingMod
         Me.Close()
     End Sub
 
-    Private Sub Disablingac()
+    Private Sub Disabling()
         ' Each call moves one pair of entries, then calls itself for the next, so the recursion
         ' goes as deep as there are files. At FileNames.Items.Count the work ends.
         If Not Hodnota = FileNames.Items.Count Then
@@ -39,7 +39,7 @@ Public Class EnablingDisablingMod
             End Try
             Try
                 My.Computer.FileSystem.MoveFile(Files.SelectedItem, MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem)
-                Disablingac()
+                Disabling()
 
             Catch ex As Exception
                 ' Only this exact message text leads to deleting the stored copy and retrying; any
@@ -49,20 +49,20 @@ Public Class EnablingDisablingMod
                         My.Computer.FileSystem.DeleteFile(MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem)
                         Try
                             My.Computer.FileSystem.MoveFile(Files.SelectedItem, MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem)
-                            Disablingac()
+                            Disabling()
 
                         Catch ex3 As Exception
                             MsgBox(ex3.Message, MsgBoxStyle.Critical, "Error :(")
-                            Disablingac()
+                            Disabling()
                         End Try
                     Catch ex2 As Exception
                         MsgBox(ex2.Message, MsgBoxStyle.Critical, "Error :(")
-                        Disablingac()
+                        Disabling()
                     End Try
 
                 Else
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
-                    Disablingac()
+                    Disabling()
                 End If
 
             End Try
@@ -74,7 +74,7 @@ Public Class EnablingDisablingMod
             Me.Close()
         End If
     End Sub
-    Private Sub Enablingac()
+    Private Sub Enabling()
         If Not Hodnota = FileNames.Items.Count Then
             Try
                 Files.SelectedIndex = Files.SelectedIndex + 1
@@ -86,22 +86,22 @@ Public Class EnablingDisablingMod
                 ' The reverse of disabling: the stored copy goes back to its full path from
                 ' Files.txt.
                 My.Computer.FileSystem.MoveFile(MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem, Files.SelectedItem)
-                Enablingac()
+                Enabling()
             Catch ex As Exception
                 If ex.Message = "The file exists." & vbNewLine Then
                     My.Computer.FileSystem.DeleteFile(Files.SelectedItem)
                     Try
                         My.Computer.FileSystem.MoveFile(MainForm.Umiestnenie & "\Mods\" & FileNames.SelectedItem, Files.SelectedItem)
-                        Enablingac()
+                        Enabling()
                     Catch ex3 As Exception
                         MsgBox(ex3.Message, MsgBoxStyle.Critical, "Error :(")
-                        Enablingac()
+                        Enabling()
 
                     End Try
 
                 Else
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Error :(")
-                    Enablingac()
+                    Enabling()
                 End If
             End Try
 
@@ -118,9 +118,9 @@ Public Class EnablingDisablingMod
         ' moves begin.
         Timer1.Stop()
         If MainForm.Button3.Text = "Enable mod" Then
-            Enablingac()
+            Enabling()
         Else
-            Disablingac()
+            Disabling()
         End If
     End Sub
 

@@ -135,9 +135,9 @@ Public Class MusicManager
     End Sub
 
     Private Sub DeleteAllMusic()
-        Dim txt As DialogResult
-        txt = MsgBox("Delete all music?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, "Delete music?")
-        If txt = Windows.Forms.DialogResult.Yes Then
+        Dim dialog As DialogResult
+        dialog = MsgBox("Delete all music?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNoCancel, "Delete music?")
+        If dialog = Windows.Forms.DialogResult.Yes Then
             If My.Computer.FileSystem.DirectoryExists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Rockstar Games\GTA V\User Music") Then
                 Try
                     ' The folder is removed with all its contents and then recreated, so it still
@@ -155,7 +155,7 @@ Public Class MusicManager
                 MsgBox("Music deleted", MsgBoxStyle.Information, "Delete all music")
             End If
             RefreshList()
-        ElseIf txt = Windows.Forms.DialogResult.No Then
+        ElseIf dialog = Windows.Forms.DialogResult.No Then
         Else
         End If
     End Sub

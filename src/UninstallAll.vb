@@ -60,11 +60,11 @@ Public Class UninstallAll
         ' Numbered folders are read from 1 upward. The first missing number ends the scan and
         ' starts deletion, and each folder found needs a Files.txt.
         If My.Computer.FileSystem.DirectoryExists(MainForm.Umiestnenie & "\" & Hodnota) Then
-            Dim Nazov As New IO.StreamReader(MainForm.Umiestnenie & "\" & Hodnota & "\" & "Files.txt")
-            Do While Nazov.Peek > -1
-                ListBox1.Items.Add(Nazov.ReadLine)
+            Dim reader As New IO.StreamReader(MainForm.Umiestnenie & "\" & Hodnota & "\" & "Files.txt")
+            Do While reader.Peek > -1
+                ListBox1.Items.Add(reader.ReadLine)
             Loop
-            Nazov.Close()
+            reader.Close()
             LoadFiles()
         Else
             ListBox1.SelectedIndex = -1
