@@ -28,13 +28,13 @@ Partial Class EditorOkno
         Me.OpenFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.SaveFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.DeleteFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.CloseEditorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ActionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ForwardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RedoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.SelectAllctrlAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -59,7 +59,7 @@ Partial Class EditorOkno
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenFileToolStripMenuItem, Me.ToolStripSeparator1, Me.SaveFileToolStripMenuItem, Me.SaveToolStripMenuItem, Me.ToolStripSeparator2, Me.DeleteFileToolStripMenuItem, Me.ToolStripSeparator3, Me.CloseEditorToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenFileToolStripMenuItem, Me.ToolStripSeparator1, Me.SaveFileToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.ToolStripSeparator2, Me.DeleteFileToolStripMenuItem, Me.ToolStripSeparator3, Me.CloseEditorToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
@@ -81,11 +81,11 @@ Partial Class EditorOkno
         Me.SaveFileToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
         Me.SaveFileToolStripMenuItem.Text = "Save"
         '
-        'SaveToolStripMenuItem
+        'SaveAsToolStripMenuItem
         '
-        Me.SaveToolStripMenuItem.Name = "SaveToolStripMenuItem"
-        Me.SaveToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
-        Me.SaveToolStripMenuItem.Text = "Save as"
+        Me.SaveAsToolStripMenuItem.Name = "SaveAsToolStripMenuItem"
+        Me.SaveAsToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
+        Me.SaveAsToolStripMenuItem.Text = "Save as"
         '
         'ToolStripSeparator2
         '
@@ -111,16 +111,16 @@ Partial Class EditorOkno
         '
         'ActionToolStripMenuItem
         '
-        Me.ActionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ForwardToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ToolStripSeparator4, Me.SelectAllctrlAToolStripMenuItem})
+        Me.ActionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ToolStripSeparator4, Me.SelectAllctrlAToolStripMenuItem})
         Me.ActionToolStripMenuItem.Name = "ActionToolStripMenuItem"
         Me.ActionToolStripMenuItem.Size = New System.Drawing.Size(39, 20)
         Me.ActionToolStripMenuItem.Text = "Edit"
         '
-        'ForwardToolStripMenuItem
+        'UndoToolStripMenuItem
         '
-        Me.ForwardToolStripMenuItem.Name = "ForwardToolStripMenuItem"
-        Me.ForwardToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.ForwardToolStripMenuItem.Text = "Undo"
+        Me.UndoToolStripMenuItem.Name = "UndoToolStripMenuItem"
+        Me.UndoToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.UndoToolStripMenuItem.Text = "Undo"
         '
         'RedoToolStripMenuItem
         '
@@ -222,13 +222,13 @@ Partial Class EditorOkno
     Friend WithEvents OpenFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents DeleteFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CloseEditorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ActionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ForwardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SelectAllctrlAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -73,7 +73,7 @@ Public Class EditTests
         Assert.Equal("new text", File.ReadAllText(Root & "/notes.txt"))
 
         ExpectFile(Root & "/copy.txt")
-        editor.SaveToolStripMenuItem.PerformClick()
+        editor.SaveAsToolStripMenuItem.PerformClick()
         Assert.Equal("new text", File.ReadAllText(Root & "/copy.txt"))
 
         editor.DeleteFileToolStripMenuItem.PerformClick()
