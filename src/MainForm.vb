@@ -14,8 +14,8 @@ Public Class MainForm
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
-    Private jedna As Boolean = False
-    Private dva As Boolean = False
+    Private ChýbalSúbor As Boolean = False
+    Private ChýbalaHra As Boolean = False
     Private Hodnota As Integer = 0
     Private Hodnota1 As Integer = 0
     Private MyListbox As New ListBox()
@@ -69,20 +69,20 @@ Public Class MainForm
         Welcome1.ShowDialog()
         If My.Computer.FileSystem.FileExists(Umiestnenie & "\GTALocation.txt") = False Then
             Welcome1Command()
-            jedna = True
+            ChýbalSúbor = True
         Else
-            jedna = False
+            ChýbalSúbor = False
 
         End If
         GTAfolder = My.Computer.FileSystem.ReadAllText(Umiestnenie & "\GTALocation.txt")
         If Not Welcome1.HraNájdená(GTAfolder) Then
             Welcome1Command()
-            dva = True
+            ChýbalaHra = True
         Else
-            dva = False
+            ChýbalaHra = False
 
         End If
-        If jedna = True And dva = True Then
+        If ChýbalSúbor = True And ChýbalaHra = True Then
             Check()
         End If
     End Sub
@@ -449,13 +449,13 @@ Public Class MainForm
         Else
             ' Keeps the selected index so the same mod is selected again after EditMod changes the
             ' list. The Try covers the list having shrunk.
-            Dim HodnotaMóduNáhodaNiekde As Integer = ListBox1.SelectedIndex
+            Dim VybranýMód As Integer = ListBox1.SelectedIndex
             EditMod.ShowDialog()
             ListBox1.Items.Clear()
             ListBox2.Items.Clear()
             LoadMods()
             Try
-                ListBox1.SelectedIndex = (HodnotaMóduNáhodaNiekde)
+                ListBox1.SelectedIndex = VybranýMód
             Catch ex As Exception
             End Try
 
