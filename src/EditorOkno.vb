@@ -73,7 +73,7 @@ Public Class EditorOkno
         End If
     End Sub
 
-    Private Sub ForwardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click
+    Private Sub UndoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click
         Try
             ' Exceptions are ignored; nothing happens when there is nothing to undo.
             RichTextBox1.Undo()
@@ -133,7 +133,7 @@ Public Class EditorOkno
 
     End Sub
 
-    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem.Click
+    Private Sub SaveAsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveAsToolStripMenuItem.Click
         UložiťAko()
     End Sub
 
